@@ -195,82 +195,85 @@ Public Class Form1
                 Case 0
                     ' q = value * 20 maps 0.0 to 10.0 onto 0 to 200 px, and assigning to an
                     ' Integer rounds. Example: 5.0 gives 100.
-                    q = m1 * 20.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(192, 192, 192, 0)), q, 25 * r, l, 20)
+                    q = m1 * 20.0 : Using br As New SolidBrush(Color.FromArgb(192, 192, 192, 0)) : g.FillRectangle(br, q, 25 * r, l, 20) : End Using
                     ' This rescales 0 to 200 px onto the 0 to 255 color channel range.
                     ' Color.FromArgb accepts only 0 to 255, so q must stay at or below 200.
                     ' Example: q = 100 gives 127.5, which rounds to 128.
-                    q = q * 255 / 200.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, q, q, 0)), 210, 25 * r, 20, 20)
+                    q = q * 255 / 200.0 : Using br As New SolidBrush(Color.FromArgb(255, q, q, 0)) : g.FillRectangle(br, 210, 25 * r, 20, 20) : End Using
 
                 Case 1
-                    q = m2 * 20.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(192, 192, 0, 0)), q, 25 * r, l, 20)
-                    q = q * 255 / 200.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, q, 0, 0)), 210, 25 * r, 20, 20)
+                    q = m2 * 20.0 : Using br As New SolidBrush(Color.FromArgb(192, 192, 0, 0)) : g.FillRectangle(br, q, 25 * r, l, 20) : End Using
+                    q = q * 255 / 200.0 : Using br As New SolidBrush(Color.FromArgb(255, q, 0, 0)) : g.FillRectangle(br, 210, 25 * r, 20, 20) : End Using
 
                 Case 2
-                    q = m3 * 20.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(192, 192, 0, 192)), q, 25 * r, l, 20)
-                    q = q * 255 / 200.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, q, 0, q)), 210, 25 * r, 20, 20)
+                    q = m3 * 20.0 : Using br As New SolidBrush(Color.FromArgb(192, 192, 0, 192)) : g.FillRectangle(br, q, 25 * r, l, 20) : End Using
+                    q = q * 255 / 200.0 : Using br As New SolidBrush(Color.FromArgb(255, q, 0, q)) : g.FillRectangle(br, 210, 25 * r, 20, 20) : End Using
 
                 Case 3
-                    q = m4 * 20.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(192, 0, 0, 192)), q, 25 * r, l, 20)
-                    q = q * 255 / 200.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, 0, 0, q)), 210, 25 * r, 20, 20)
+                    q = m4 * 20.0 : Using br As New SolidBrush(Color.FromArgb(192, 0, 0, 192)) : g.FillRectangle(br, q, 25 * r, l, 20) : End Using
+                    q = q * 255 / 200.0 : Using br As New SolidBrush(Color.FromArgb(255, 0, 0, q)) : g.FillRectangle(br, 210, 25 * r, 20, 20) : End Using
 
                 Case 4
-                    q = m5 * 20.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(192, 0, 192, 192)), q, 25 * r, l, 20)
-                    q = q * 255 / 200.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, 0, q, q)), 210, 25 * r, 20, 20)
+                    q = m5 * 20.0 : Using br As New SolidBrush(Color.FromArgb(192, 0, 192, 192)) : g.FillRectangle(br, q, 25 * r, l, 20) : End Using
+                    q = q * 255 / 200.0 : Using br As New SolidBrush(Color.FromArgb(255, 0, q, q)) : g.FillRectangle(br, 210, 25 * r, 20, 20) : End Using
 
                 Case 5
-                    q = d1 * 20.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, 255, 255, 0)), q, 25 * r, l, 20)
-                    q = q * 255 / 200.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, q, q, 0)), 210, 25 * r, 20, 20)
+                    q = d1 * 20.0 : Using br As New SolidBrush(Color.FromArgb(255, 255, 255, 0)) : g.FillRectangle(br, q, 25 * r, l, 20) : End Using
+                    q = q * 255 / 200.0 : Using br As New SolidBrush(Color.FromArgb(255, q, q, 0)) : g.FillRectangle(br, 210, 25 * r, 20, 20) : End Using
 
                 Case 6
-                    q = d2 * 20.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, 255, 0, 0)), q, 25 * r, l, 20)
-                    q = q * 255 / 200.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, q, 0, 0)), 210, 25 * r, 20, 20)
+                    q = d2 * 20.0 : Using br As New SolidBrush(Color.FromArgb(255, 255, 0, 0)) : g.FillRectangle(br, q, 25 * r, l, 20) : End Using
+                    q = q * 255 / 200.0 : Using br As New SolidBrush(Color.FromArgb(255, q, 0, 0)) : g.FillRectangle(br, 210, 25 * r, 20, 20) : End Using
 
                 Case 7
-                    q = d3 * 20.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, 255, 0, 255)), q, 25 * r, l, 20)
-                    q = q * 255 / 200.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, q, 0, q)), 210, 25 * r, 20, 20)
+                    q = d3 * 20.0 : Using br As New SolidBrush(Color.FromArgb(255, 255, 0, 255)) : g.FillRectangle(br, q, 25 * r, l, 20) : End Using
+                    q = q * 255 / 200.0 : Using br As New SolidBrush(Color.FromArgb(255, q, 0, q)) : g.FillRectangle(br, 210, 25 * r, 20, 20) : End Using
 
                 Case 8
-                    q = d4 * 20.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, 0, 0, 255)), q, 25 * r, l, 20)
-                    q = q * 255 / 200.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, 0, 0, q)), 210, 25 * r, 20, 20)
+                    q = d4 * 20.0 : Using br As New SolidBrush(Color.FromArgb(255, 0, 0, 255)) : g.FillRectangle(br, q, 25 * r, l, 20) : End Using
+                    q = q * 255 / 200.0 : Using br As New SolidBrush(Color.FromArgb(255, 0, 0, q)) : g.FillRectangle(br, 210, 25 * r, 20, 20) : End Using
 
                 Case 9
-                    q = d5 * 20.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, 0, 255, 255)), q, 25 * r, l, 20)
-                    q = q * 255 / 200.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, 0, q, q)), 210, 25 * r, 20, 20)
+                    q = d5 * 20.0 : Using br As New SolidBrush(Color.FromArgb(255, 0, 255, 255)) : g.FillRectangle(br, q, 25 * r, l, 20) : End Using
+                    q = q * 255 / 200.0 : Using br As New SolidBrush(Color.FromArgb(255, 0, q, q)) : g.FillRectangle(br, 210, 25 * r, 20, 20) : End Using
 
                 Case 10
-                    q = max * 20.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, 0, 255, 0)), q, 25 * r, l, 20)
-                    q = q * 255 / 200.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, 0, q, 0)), 210, 25 * r, 20, 20)
+                    q = max * 20.0 : Using br As New SolidBrush(Color.FromArgb(255, 0, 255, 0)) : g.FillRectangle(br, q, 25 * r, l, 20) : End Using
+                    q = q * 255 / 200.0 : Using br As New SolidBrush(Color.FromArgb(255, 0, q, 0)) : g.FillRectangle(br, 210, 25 * r, 20, 20) : End Using
 
                 Case 11
-                    q = med * 20.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, 0, 128, 0)), q, 25 * r, l, 20)
-                    q = q * 255 / 200.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, q / 2, q, q / 2)), 210, 25 * r, 20, 20)
+                    q = med * 20.0 : Using br As New SolidBrush(Color.FromArgb(255, 0, 128, 0)) : g.FillRectangle(br, q, 25 * r, l, 20) : End Using
+                    q = q * 255 / 200.0 : Using br As New SolidBrush(Color.FromArgb(255, q / 2, q, q / 2)) : g.FillRectangle(br, 210, 25 * r, 20, 20) : End Using
 
                 Case 12
-                    q = min * 20.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, 0, 32, 0)), q, 25 * r, l, 20)
-                    q = q * 255 / 200.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, q, q, q)), 210, 25 * r, 20, 20)
+                    q = min * 20.0 : Using br As New SolidBrush(Color.FromArgb(255, 0, 32, 0)) : g.FillRectangle(br, q, 25 * r, l, 20) : End Using
+                    q = q * 255 / 200.0 : Using br As New SolidBrush(Color.FromArgb(255, q, q, q)) : g.FillRectangle(br, 210, 25 * r, 20, 20) : End Using
 
                 Case 13
-                    q = mdm1 * 20.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, 255, 255, 128)), q, 25 * r, l, 20)
-                    q = q * 255 / 200.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, q, q, 0)), 210, 25 * r, 20, 20)
+                    q = mdm1 * 20.0 : Using br As New SolidBrush(Color.FromArgb(255, 255, 255, 128)) : g.FillRectangle(br, q, 25 * r, l, 20) : End Using
+                    q = q * 255 / 200.0 : Using br As New SolidBrush(Color.FromArgb(255, q, q, 0)) : g.FillRectangle(br, 210, 25 * r, 20, 20) : End Using
 
                 Case 14
-                    q = mdm2 * 20.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, 255, 128, 128)), q, 25 * r, l, 20)
-                    q = q * 255 / 200.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, q, 0, 0)), 210, 25 * r, 20, 20)
+                    q = mdm2 * 20.0 : Using br As New SolidBrush(Color.FromArgb(255, 255, 128, 128)) : g.FillRectangle(br, q, 25 * r, l, 20) : End Using
+                    q = q * 255 / 200.0 : Using br As New SolidBrush(Color.FromArgb(255, q, 0, 0)) : g.FillRectangle(br, 210, 25 * r, 20, 20) : End Using
 
                 Case 15
-                    q = mdm3 * 20.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, 255, 128, 255)), q, 25 * r, l, 20)
-                    q = q * 255 / 200.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, q, 0, q)), 210, 25 * r, 20, 20)
+                    q = mdm3 * 20.0 : Using br As New SolidBrush(Color.FromArgb(255, 255, 128, 255)) : g.FillRectangle(br, q, 25 * r, l, 20) : End Using
+                    q = q * 255 / 200.0 : Using br As New SolidBrush(Color.FromArgb(255, q, 0, q)) : g.FillRectangle(br, 210, 25 * r, 20, 20) : End Using
 
                 Case 16
-                    q = mdm4 * 20.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, 128, 128, 255)), q, 25 * r, l, 20)
-                    q = q * 255 / 200.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, 0, 0, q)), 210, 25 * r, 20, 20)
+                    q = mdm4 * 20.0 : Using br As New SolidBrush(Color.FromArgb(255, 128, 128, 255)) : g.FillRectangle(br, q, 25 * r, l, 20) : End Using
+                    q = q * 255 / 200.0 : Using br As New SolidBrush(Color.FromArgb(255, 0, 0, q)) : g.FillRectangle(br, 210, 25 * r, 20, 20) : End Using
 
                 Case 17
-                    q = mdm5 * 20.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, 128, 255, 255)), q, 25 * r, l, 20)
-                    q = q * 255 / 200.0 : g.FillRectangle(New SolidBrush(Color.FromArgb(255, 0, q, q)), 210, 25 * r, 20, 20)
+                    q = mdm5 * 20.0 : Using br As New SolidBrush(Color.FromArgb(255, 128, 255, 255)) : g.FillRectangle(br, q, 25 * r, l, 20) : End Using
+                    q = q * 255 / 200.0 : Using br As New SolidBrush(Color.FromArgb(255, 0, q, q)) : g.FillRectangle(br, 210, 25 * r, 20, 20) : End Using
 
             End Select
         Next
+        g.Dispose() : pen0.Dispose() : sb.Dispose() : sg.Dispose()
+        ' The chart drawn last time is replaced, so its bitmap is released.
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         PictureBox1.Image = bgnsdb
 
     End Sub

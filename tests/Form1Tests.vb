@@ -124,6 +124,11 @@ Public Class Form1Tests
             Dim swatch = chart.GetPixel(220, y)
             Assert.Equal(128, Math.Max(swatch.R, Math.Max(swatch.G, swatch.B)))
         Next
+
+        ' A redraw replaces the chart and releases the one it replaces.
+        form.Button1.PerformClick()
+        Assert.NotSame(chart, form.PictureBox1.Image)
+        Assert.Throws(Of ArgumentException)(Function() chart.Width)
     End Sub
 
     <Fact>
