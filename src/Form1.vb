@@ -35,7 +35,7 @@ Public Class Form1
         Dim mdm4 As Double
         Dim mdm5 As Double
         Dim l As Integer
-        Dim bgnsdb As Bitmap
+        Dim chartBitmap As Bitmap
         Dim g As Graphics
         Dim r As Integer
         Dim pen0 As Pen
@@ -173,8 +173,8 @@ Public Class Form1
         l = 5
         ' 18 rows at a 25 px pitch, each 20 px tall, end at 17 * 25 + 20 = 445, within the 450 px
         ' height. The swatch column ends at 230 of 240.
-        bgnsdb = New Bitmap(240, 450)
-        g = Graphics.FromImage(bgnsdb)
+        chartBitmap = New Bitmap(240, 450)
+        g = Graphics.FromImage(chartBitmap)
         pen0 = New Pen(Color.FromArgb(255, 0, 0, 0), 1)
         sb = New SolidBrush(Color.FromArgb(255, 255, 255, 255))
         sg = New SolidBrush(Color.FromArgb(255, 192, 192, 192))
@@ -274,7 +274,7 @@ Public Class Form1
         g.Dispose() : pen0.Dispose() : sb.Dispose() : sg.Dispose()
         ' The chart drawn last time is replaced, so its bitmap is released.
         If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
-        PictureBox1.Image = bgnsdb
+        PictureBox1.Image = chartBitmap
 
     End Sub
 
